@@ -1,0 +1,54 @@
+Partial Class ConfigForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LtbPPLSpecularColorMult As LabeledHorizontalTrackBar
+    Friend WithEvents Label68 As Label
+    Friend WithEvents LtbPPLSpecularColorMax As LabeledHorizontalTrackBar
+    Friend WithEvents LtbPPLSpecularColorMin As LabeledHorizontalTrackBar
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label67 As Label
+    Friend WithEvents LPplInfo As Label
+    Friend WithEvents PbPpl As PictureBox
+    Friend WithEvents LtbPPLSpecularGlossMult As LabeledHorizontalTrackBar
+    Friend WithEvents Label69 As Label
+    Friend WithEvents LtbPPLSpecularGlossMax As LabeledHorizontalTrackBar
+    Friend WithEvents LtbPPLSpecularGlossMin As LabeledHorizontalTrackBar
+    Friend WithEvents Label70 As Label
+    Friend WithEvents Label71 As Label
+    Friend WithEvents TpDof As TabPage
+    Friend WithEvents Label75 As Label
+    Friend WithEvents LtbDofPasses As LabeledHorizontalTrackBar
+    Friend WithEvents LDofInfo As Label
+    Friend WithEvents PbDof As PictureBox
+    Friend WithEvents CbDof As CheckBox
+    Friend WithEvents CbDofQ As ComboBox
+    Friend WithEvents Label73 As Label
+    Friend WithEvents Label77 As Label
+    Friend WithEvents LtbDofBlurinessRange As LabeledHorizontalTrackBar
+    Friend WithEvents LtbDofFocusRange As LabeledHorizontalTrackBar
+    Friend WithEvents Label76 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents LtbDepthBias As LabeledHorizontalTrackBar
+    Friend WithEvents BRestoreInput As Button
+    Friend WithEvents GetEnbFile As OpenFileDialog
+    Friend WithEvents MMain As MenuStrip
+    Friend WithEvents BSettings As ToolStripButton
+    Friend WithEvents BExit As ToolStripButton
+    Friend WithEvents ToolStripStatusLabel1 As ToolStripStatusLabel
+    Friend WithEvents CbActiveProfile As ToolStripButton
+    Friend WithEvents BNew As ToolStripButton
+    Friend WithEvents BSave As ToolStripSplitButton
+    Friend WithEvents BSaveAs As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents BDelete As ToolStripMenuItem
+    Friend WithEvents Label1 As Label
+    Friend WithEvents ToolStripDropDownButton2 As ToolStripDropDownButton
+    Friend WithEvents BEnbWeb As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents BSysReq As ToolStripMenuItem
+    Friend WithEvents BProbSolve As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents BAbout As ToolStripMenuItem
+    Friend WithEvents BAutoConfig As ToolStripMenuItem
+    Friend WithEvents BBrowseProfiles As ToolStripMenuItem
+End Class

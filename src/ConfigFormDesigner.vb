@@ -1,0 +1,4 @@
+Partial Class ConfigForm
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -8,7 +8,7 @@ Partial Public Class ConfigForm
 
 #Region "Shared variables"
 
-    Public WithEvents Settings As Settings
+    Public WithEvents Settings As New Settings
 
     Private Property SettingsChanged As Boolean
         Get

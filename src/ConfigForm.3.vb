@@ -73,7 +73,7 @@ Partial Public Class ConfigForm
 #End Region
 
 #Region " Input "
-    Private Sub BDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BDelete.Click
         If CurrentProfile.IsDefault Then
             MsgBox("You cannot delete the default profile", MsgBoxStyle.Information)
             Exit Sub

@@ -928,7 +928,7 @@ Partial Class ConfigForm
         Me.LtbBloomConstantPowerNight.Size = New System.Drawing.Size(101, 45)
         Me.LtbBloomConstantPowerNight.SmallChange = 1
         Me.LtbBloomConstantPowerNight.TabIndex = 38
-        Me.LtbBloomConstantPowerNight.Tag = "bloomConstantDayPower"
+        Me.LtbBloomConstantPowerNight.Tag = "bloomConstantNightPower"
         Me.LtbBloomConstantPowerNight.TickFrequency = 10
         Me.LtbBloomConstantPowerNight.Value = 0
         Me.LtbBloomConstantPowerNight.ValueLabelAlignment = System.Windows.Forms.HorizontalAlignment.Center

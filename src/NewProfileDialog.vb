@@ -12,7 +12,7 @@ Public Class NewProfileDialog
             Return
         End If
 
-        If My.Computer.FileSystem.FileExists(Me.TbPath.Text & "\" & s) Then
+        If My.Computer.FileSystem.FileExists(Me.TbPath.Text & "\" & s & ".ini") Then
             Me.TbErr.SetError(Me.TbName, "A profile with this name already exists")
             Return
         End If

@@ -634,7 +634,7 @@ Partial Public Class ConfigForm
                     Exit Sub
                 End Try
 
-                Dim NewProf As New Profile(My.Computer.FileSystem.GetName(Me.GetEnbFile.FileName), LoadedEnb)
+                Dim NewProf As New Profile(Profile.GetProfileNameFromFile(Me.GetEnbFile.FileName), LoadedEnb)
 
                 Try
                     ' AddProfile throwing, for example on a clashing name, leads to asking for

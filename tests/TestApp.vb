@@ -1,3 +1,5 @@
+Imports System.Net
+Imports System.Net.Sockets
 Imports System.Threading
 
 ''' <summary>
@@ -15,6 +17,8 @@ Public NotInheritable Class TestApp
     Public ReadOnly Game As String = Path.Combine(Root, "GTA San Andreas")
     Private ReadOnly OldContext As SynchronizationContext = SynchronizationContext.Current
     Private ReadOnly Timers As New List(Of System.Windows.Forms.Timer)
+    Private ReadOnly OldProxy As IWebProxy = WebRequest.DefaultWebProxy
+    Private Server As Process
 
     ''' <summary>
     ''' Without a settings.ini the program takes it for its first run.
@@ -48,6 +52,28 @@ Public NotInheritable Class TestApp
         Enb.SaveToFile(FileName)
         Return FileName
     End Function
+
+    ''' <summary>
+    ''' Starts the web stand-in on a free port, serving the given folder, and sends the program's
+    ''' requests to it as http_proxy does in the start command.
+    ''' </summary>
+    Public Sub StartWebServer(ByVal DataFolder As String)
+        Dim Probe As New TcpListener(IPAddress.Loopback, 0)
+        Probe.Start()
+        Dim Port As Integer = CType(Probe.LocalEndpoint, IPEndPoint).Port
+        Probe.Stop()
+        Server = Process.Start(New ProcessStartInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WebServer.exe"), Port & " """ & DataFolder & """") With {.UseShellExecute = False})
+        WaitFor(Function()
+                    Try
+                        Using Client As New TcpClient("127.0.0.1", Port)
+                        End Using
+                        Return True
+                    Catch ex As SocketException
+                        Return False
+                    End Try
+                End Function)
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & Port)
+    End Sub
 
     Public ReadOnly Property Form As ConfigForm
         Get
@@ -127,6 +153,9 @@ Public NotInheritable Class TestApp
         App.Forms.AboutEnbCfg = Nothing
         App.Forms.FirstRunDialog = Nothing
         SynchronizationContext.SetSynchronizationContext(OldContext)
+        WebRequest.DefaultWebProxy = OldProxy
+        If Server IsNot Nothing Then Server.Kill()
+        Environment.SetEnvironmentVariable("GPUZ_CARD", Nothing)
         Try
             Directory.Delete(Root, True)
         Catch ex As IOException

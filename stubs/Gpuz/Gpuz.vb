@@ -9,8 +9,11 @@ Module Gpuz
             Return 1
         End If
 
-        ' The dump is written in the tool's own folder, where the configurator looks for it.
-        Dim DumpFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Path.GetFileName(Args(1)))
+        ' The dump is written in the tool's own folder, where the configurator looks for it. The
+        ' configurator names this program with a "\" before its file name, which is read as a
+        ' separator here too.
+        Dim Folder As String = Path.GetDirectoryName(Reflection.Assembly.GetEntryAssembly.Location.Replace("\"c, Path.DirectorySeparatorChar))
+        Dim DumpFile As String = Path.Combine(Folder, Path.GetFileName(Args(1)))
         If File.Exists(DumpFile) Then File.Delete(DumpFile)
 
         Dim Card() As String = (If(Environment.GetEnvironmentVariable("GPUZ_CARD"), "")).Split(","c)

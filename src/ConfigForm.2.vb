@@ -687,7 +687,9 @@ Partial Public Class ConfigForm
     End Sub
 
     Private Sub BExit_Click(sender As Object, e As EventArgs) Handles BExit.Click
-        Application.Exit()
+        ' Closing the main window ends the program through the same FormClosing and FormClosed
+        ' handlers as the window's close button; Application.Exit skips FormClosed under Mono.
+        Me.Close()
     End Sub
 
 #End Region

@@ -61,7 +61,7 @@ Public Class StartTests
             Dim Asked As New List(Of String)
             T.AnswerMessageBox("No", Asked)
 
-            F.Close()
+            F.BExit.PerformClick()
 
             Assert.Single(Asked)
             Assert.Equal(Before, File.ReadAllText(Profile))

@@ -43,10 +43,10 @@ Public Class INIFile
     End Function
 
     Public Class INISection
-        Public Name As String
-        Public Keys As New List(Of INIKey)
+        Friend Name As String
+        Friend Keys As New List(Of INIKey)
 
-        Public Sub New(ByVal Name As String)
+        Friend Sub New(ByVal Name As String)
             Me.Name = Name
         End Sub
 
@@ -61,10 +61,10 @@ Public Class INIFile
         End Function
 
         Public Class INIKey
-            Public Name As String
+            Friend Name As String
             Public value As String
 
-            Public Sub New(ByVal Name As String, ByVal Value As String)
+            Friend Sub New(ByVal Name As String, ByVal Value As String)
                 Me.Name = Name
                 Me.value = Value
             End Sub

@@ -391,6 +391,7 @@ Public Class ENBSettings
             .WriteLine("AllowAntialias=" & BoolToString(AllowAntialias))
             .WriteLine("BugFixMode=" & BugFixMode)
             .WriteLine("SkipShaderOptimization=" & BoolToString(SkipShaderOptimization))
+            .WriteLine("QuadVertexBuffer=" & BoolToString(QuadVertexBuffer))
             .WriteLine("EnableShaders_3_0=" & BoolToString(EnableShaders_3_0))
             .WriteLine("AdditionalConfigFile=" & AdditionalConfigFile)
             .WriteLine("[EFFECT]")

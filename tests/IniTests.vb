@@ -3,7 +3,7 @@ Public Class IniTests
     Public Sub AProfileSavedAndReadBackKeepsItsValues()
         Dim FileName = Path.GetTempFileName()
         Dim Saved As New ENBSettings With {.BloomCurveDay = -7, .DarkeningAmountNight = -55, .MaxAnisotropy = ENBSettings.AnisotropyFilteringLevel.x16,
-            .FilterQuality = ENBSettings.EffectQuality.Maximum, .ShadowFilterQuality = ENBSettings.EffectQuality.Average, .KeyBloom = Keys.F5, .ProxyLibrary = "d3d9=proxy.dll"}
+            .FilterQuality = ENBSettings.EffectQuality.Maximum, .ShadowFilterQuality = ENBSettings.EffectQuality.Average, .KeyBloom = Keys.F5, .ProxyLibrary = "d3d9=proxy.dll", .QuadVertexBuffer = True}
         Saved.SaveToFile(FileName)
 
         Dim Read As New ENBSettings(FileName)
@@ -16,6 +16,7 @@ Public Class IniTests
         Assert.Equal(ENBSettings.EffectQuality.Average, Read.ShadowFilterQuality)
         Assert.Equal(Keys.F5, Read.KeyBloom)
         Assert.Equal("d3d9=proxy.dll", Read.ProxyLibrary)
+        Assert.True(Read.QuadVertexBuffer)
     End Sub
 
     <Fact>

@@ -76,8 +76,9 @@ Public Class AutoConfigActionDialog
 
     Private Sub AutoConfigActionDialog_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
-        If BgwHardware.IsBusy Then
+        If BgwHardware.IsBusy Or BgwOnline.IsBusy Then
             BgwHardware.CancelAsync()
+            BgwOnline.CancelAsync()
             LStatus.Text = "Cancelling..."
             e.Cancel = True
         Else
@@ -107,6 +108,7 @@ Public Class AutoConfigActionDialog
         Try
             Dim ProcessInfo As New ProcessStartInfo(My.Application.Info.DirectoryPath + "\gpuz.exe", "-dump videocard.xml")
             ProcessInfo.Verb = "runas"
+            ProcessInfo.WorkingDirectory = My.Application.Info.DirectoryPath
             Process = System.Diagnostics.Process.Start(ProcessInfo)
 
             While Process.HasExited = False
@@ -193,6 +195,7 @@ Public Class AutoConfigActionDialog
         Dim Info As VideocardInfo = e.Argument
         Dim ConfigsList As String
         Dim Request As System.Net.WebRequest
+        Dim Response As System.Net.WebResponse = Nothing
 
         Try
             Request = System.Net.WebRequest.Create("http://configs.example/enb/config/configs.dat")
@@ -207,7 +210,7 @@ Public Class AutoConfigActionDialog
         StatusAsync = "Retrieving auto-configurations list..."
 
         Try
-            Dim Response As System.Net.WebResponse = Request.GetResponse()
+            Response = Request.GetResponse()
             Dim Stream As System.IO.Stream = Response.GetResponseStream
 
             Dim ReadBytes As Int64 = 1
@@ -234,6 +237,8 @@ Public Class AutoConfigActionDialog
                    "Download the latest version of this application and then select offline auto-configuration mode.", MsgBoxStyle.Exclamation)
             e.Cancel = True
             Return
+        Finally
+            If Response IsNot Nothing Then Response.Close()
         End Try
 
         If ConfigsList.Length > 0 Then
@@ -259,7 +264,7 @@ Public Class AutoConfigActionDialog
             Dim ConfigData As String = ""
 
             Try
-                Dim Response As System.Net.WebResponse = Request.GetResponse()
+                Response = Request.GetResponse()
                 Dim Stream As System.IO.Stream = Response.GetResponseStream
 
                 Dim ReadBytes As Int64 = 1
@@ -293,6 +298,8 @@ Public Class AutoConfigActionDialog
                 MsgBox("Unable to download the matching configuration.", MsgBoxStyle.Exclamation)
                 e.Cancel = True
                 Return
+            Finally
+                If Response IsNot Nothing Then Response.Close()
             End Try
 
             e.Result = {Info, ConfigName}
@@ -328,7 +335,7 @@ Public Class AutoConfigActionDialog
     End Sub
 
     Private Sub BgwOnline_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BgwOnline.RunWorkerCompleted
-        If e.Cancelled Then
+        If e.Cancelled Or e.Error IsNot Nothing Then
             Me.Close()
         Else
             Dim Info As VideocardInfo = e.Result(0)
@@ -404,10 +411,12 @@ Public Class AutoConfigActionDialog
                 Line = Line.Remove(0, 1)
             End If
 
+            ' An empty or malformed line, such as the one after a closing line break, is passed over.
             LineValues = Line.Split(New Char() {ControlChars.Tab})
-            GPUCoreClocks = LineValues(0)
-            GPUMemoryClocks = LineValues(1)
-            GPUShaderClocks = LineValues(2)
+            If LineValues.Length < 3 OrElse Not Integer.TryParse(LineValues(0), GPUCoreClocks) OrElse _
+               Not Integer.TryParse(LineValues(1), GPUMemoryClocks) OrElse Not Integer.TryParse(LineValues(2), GPUShaderClocks) Then
+                Continue For
+            End If
 
             ' Calculate where the configuration from the database differs from our configuration                  
             Distance = GPUCoreClocks - info.CoreClock + GPUMemoryClocks - info.MemoryClock

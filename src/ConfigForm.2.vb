@@ -572,12 +572,12 @@ Partial Public Class ConfigForm
         s.KeyScreenshot = IkbScreenshot.InputKey
         s.KeyShowFPS = IkbFps.InputKey
 
-        ' The "*" is cleared before the file writes below.
-        Me.SettingsChanged = False
-
         ' Each profile is stored as <ProfileFolder>\<Name>.ini, the same path ProfileRemoved
         ' deletes.
         s.SaveToFile(Settings.ProfileFolder & "\" & CurrentProfile.Name & ".ini")
+
+        ' The "*" is cleared once the profile file is written.
+        Me.SettingsChanged = False
 
         ' Only the main profile is also copied into the mod's configuration file.
         If Me.Settings.IsMainProfile(CurrentProfile) Then

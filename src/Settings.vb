@@ -61,20 +61,22 @@ Public Class Settings
         'INIFile doesn't support writing yet, so...
         Dim sw As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(File, False)
 
-        With sw
-            .WriteLine("[GTA]")
-            .WriteLine("GtaPath=" & GtaPath)
+        Try
+            With sw
+                .WriteLine("[GTA]")
+                .WriteLine("GtaPath=" & GtaPath)
 
-            .WriteLine("[Profile]")
-            .WriteLine("ProfilePath=" & ProfileFolder)
-            .WriteLine("MainProfile=" & MainProfileName)
-            .WriteLine("AutoSave=" & AutoSave)
+                .WriteLine("[Profile]")
+                .WriteLine("ProfilePath=" & ProfileFolder)
+                .WriteLine("MainProfile=" & MainProfileName)
+                .WriteLine("AutoSave=" & AutoSave)
 
-            .WriteLine("[Update]")
-            .WriteLine("CheckForUpdates=" & CheckForUpdates)
-        End With
-
-        sw.Close()
+                .WriteLine("[Update]")
+                .WriteLine("CheckForUpdates=" & CheckForUpdates)
+            End With
+        Finally
+            sw.Close()
+        End Try
     End Sub
 
     Public Class ProfileNameInUseException

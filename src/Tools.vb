@@ -80,7 +80,8 @@ Module Tools
             Dim Value As Integer = 0
 
             If Integer.TryParse(Dummy, Value) Then
-                If Value > CInt(My.Application.Info.Version.ToString().Replace(".", "")) Then e.Result(0) = True
+                ' The server's number has one digit for each part after the major one: 1100 is 1.1.0.0.
+                If New Version(Value \ 1000, (Value \ 100) Mod 10, (Value \ 10) Mod 10, Value Mod 10) > My.Application.Info.Version Then e.Result(0) = True
             End If
 
         Catch ex As Exception

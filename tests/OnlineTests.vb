@@ -52,11 +52,40 @@ Public Class OnlineTests
     End Sub
 
     <Fact>
+    Public Sub ClosingTheDialogDuringTheDownloadCancelsOnlineAutoConfiguration()
+        Using T As New TestApp()
+            T.StartWebServer(TestApp.RepoPath("stubs/web"))
+            Environment.SetEnvironmentVariable("GPUZ_CARD", "640,990,1490,3.0")
+            Dim F = T.Open()
+            Dim D = App.Forms.AutoConfigActionDialog
+            D.OnlineMode = True
+
+            ' The web stand-in answers one connection at a time, so an idle one holds the
+            ' program's download until the dialog has been closed.
+            Dim Idle As New Net.Sockets.TcpClient("127.0.0.1", CType(Net.WebRequest.DefaultWebProxy, Net.WebProxy).Address.Port)
+            T.Answer("AutoConfigActionDialog", Sub()
+                                                   TestApp.WaitFor(Function() D.BgwOnline.IsBusy)
+                                                   D.Close()
+                                                   Idle.Close()
+                                               End Sub)
+            D.ShowDialog()
+
+            ' The dialog closes once the download has stopped, and nothing of it is kept.
+            Assert.False(D.BgwOnline.IsBusy)
+            TestApp.Pump(300)
+            Assert.Null(F.Settings.GetProfileByName("autoconfig"))
+            Assert.False(File.Exists(Path.Combine(T.Configs, "650-1000-1500.ini")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OfflineAutoConfigurationWeighsConfigsAboveTheCardMore()
         Using T As New TestApp()
             ' 750-1100-1700 lies 340 above this card and 575-900-1350 lies 385 below it; above
             ' counts 1.5 times, so the lower one is nearer.
             Environment.SetEnvironmentVariable("GPUZ_CARD", "670,1010,1530,2.0")
+            ' A list that ends with a line break reads as the same three configs.
+            File.AppendAllText(Path.Combine(T.Configs, "configs.dat"), vbCrLf)
             Dim F = T.Open()
             Dim D = App.Forms.AutoConfigActionDialog
             D.OnlineMode = False

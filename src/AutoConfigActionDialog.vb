@@ -403,7 +403,7 @@ Public Class AutoConfigActionDialog
         Dim GPUShaderClocks As Integer
         Dim LineValues() As String
         Dim Distance As Integer
-        Dim dDistance As Integer = -100000
+        Dim BestDistance As Integer = -100000
 
         For Each Line As String In configsText.Split(New Char() {ControlChars.Cr})
             ' Split the Line into three parts
@@ -430,9 +430,9 @@ Public Class AutoConfigActionDialog
             End If
 
             ' Is the current distance closer to our configuration than the previous one?
-            If Math.Abs(Distance) < Math.Abs(dDistance) Then
+            If Math.Abs(Distance) < Math.Abs(BestDistance) Then
                 BestConfig = New Integer() {GPUCoreClocks, GPUMemoryClocks, GPUShaderClocks}
-                dDistance = Distance
+                BestDistance = Distance
             End If
         Next
 

@@ -106,7 +106,7 @@ Partial Public Class ConfigForm
     ''' <summary>
     ''' Covers every hotkey box plus the input tab itself.
     ''' </summary>
-    Private Sub IkbOcclusion_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IkbBloom.TextChanged, IkbCombination.TextChanged, IkbFps.TextChanged, IkbMod.TextChanged, IkbOcclusion.TextChanged, IkbReflection.TextChanged, IkbScreenshot.TextChanged, IkbShadow.TextChanged, IkbWater.TextChanged, TpInput.TextChanged
+    Private Sub InputKeyBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IkbBloom.TextChanged, IkbCombination.TextChanged, IkbFps.TextChanged, IkbMod.TextChanged, IkbOcclusion.TextChanged, IkbReflection.TextChanged, IkbScreenshot.TextChanged, IkbShadow.TextChanged, IkbWater.TextChanged, TpInput.TextChanged
         SettingsChanged = True
     End Sub
 #End Region
@@ -289,7 +289,7 @@ Partial Public Class ConfigForm
     ''' Handles the main part of the BSave split button and uses the same default-profile rule as
     ''' Save().
     ''' </summary>
-    Private Sub Save(ByVal sender As Object, ByVal e As System.EventArgs) Handles BSave.ButtonClick
+    Private Sub BSave_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles BSave.ButtonClick
         Save()
     End Sub
 End Class

@@ -12,17 +12,17 @@ Module Tools
 
         If String.IsNullOrEmpty(Name) Then Return ""
 
-        Dim Dummy As String = ""
+        Dim Filtered As String = ""
         For y As Integer = 0 To Name.Length - 1
             ' Passes each character through the system ANSI code page using Asc and Chr.
-            Dummy &= Chr(Asc(Name(y)))
+            Filtered &= Chr(Asc(Name(y)))
         Next
 
         For i As Integer = 0 To BadChars.Length - 1
-            Dummy = Dummy.Replace(BadChars(i), "")
+            Filtered = Filtered.Replace(BadChars(i), "")
         Next
 
-        Return Dummy
+        Return Filtered
     End Function
     Public Function GetGtaFolder() As String
         Dim GtaPath = ""
@@ -50,10 +50,10 @@ Module Tools
     End Function
 
     Public Sub CheckForUpdates(Optional ByVal Silent As Boolean = True)
-        Dim Dummy As New BackgroundWorker
-        AddHandler Dummy.DoWork, AddressOf CheckForUpdatesAsync
-        AddHandler Dummy.RunWorkerCompleted, AddressOf CheckForUpdatesDone
-        Dummy.RunWorkerAsync(Silent)
+        Dim Worker As New BackgroundWorker
+        AddHandler Worker.DoWork, AddressOf CheckForUpdatesAsync
+        AddHandler Worker.RunWorkerCompleted, AddressOf CheckForUpdatesDone
+        Worker.RunWorkerAsync(Silent)
 
     End Sub
     Private Sub CheckForUpdatesAsync(ByVal bgw As BackgroundWorker, ByVal e As DoWorkEventArgs)
@@ -91,12 +91,12 @@ Module Tools
     End Sub
 
     Private Sub CheckForUpdatesDone(ByVal bgw As BackgroundWorker, ByVal e As RunWorkerCompletedEventArgs)
-        Dim UpdateAvailable As Boolean = e.Result(0), AutoUpdate As Boolean = e.Result(1)
+        Dim UpdateAvailable As Boolean = e.Result(0), Silent As Boolean = e.Result(1)
         If UpdateAvailable Then
             ConfigForm.ShowUpdateDialog()
         Else
             ' The message appears only for a check the user started.
-            If AutoUpdate = False Then MsgBox("At the moment no newer version is available.", MsgBoxStyle.Information)
+            If Silent = False Then MsgBox("At the moment no newer version is available.", MsgBoxStyle.Information)
         End If
 
         bgw.Dispose()

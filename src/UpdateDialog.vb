@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 Public Class UpdateDialog
-    Private Sub BCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BClose.Click
+    Private Sub BClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BClose.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub

@@ -229,8 +229,6 @@ Public Class AutoConfigActionDialog
             End While
 
             ConfigsList = StringBuilder.ToString
-
-            Response.Close()
         Catch ex As Exception
             MsgBox("An error occurred while retrieving information from the auto-configuration database." + vbCrLf + vbCrLf + _
                    "Error message: " + ex.Message + vbCrLf + vbCrLf + _
@@ -292,8 +290,6 @@ Public Class AutoConfigActionDialog
                 ProgressAsync = 100
 
                 ConfigData = StringBuilder.ToString
-
-                Response.Close()
             Catch ex As Exception
                 MsgBox("Unable to download the matching configuration.", MsgBoxStyle.Exclamation)
                 e.Cancel = True

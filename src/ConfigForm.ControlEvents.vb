@@ -99,8 +99,6 @@ Partial Public Class ConfigForm
         IkbScreenshot.InputKey = DefaultSettings.KeyScreenshot
         IkbShadow.InputKey = DefaultSettings.KeyShadow
         IkbWater.InputKey = DefaultSettings.KeyWater
-
-        DefaultSettings = Nothing
     End Sub
 
     ''' <summary>
@@ -113,25 +111,24 @@ Partial Public Class ConfigForm
 
 #Region "Settings Dialog"
     Private Sub BSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BSettings.Click
-        Dim Dialog = SettingsDialog
-        Dialog.TbGtaPath.Text = Settings.GtaPath
-        Dialog.TbProfilePath.Text = Settings.ProfileFolder
-        Dialog.CbAutoSave.Checked = Settings.AutoSave
-        Dialog.CbAutoUpdate.Checked = Settings.CheckForUpdates
+        SettingsDialog.TbGtaPath.Text = Settings.GtaPath
+        SettingsDialog.TbProfilePath.Text = Settings.ProfileFolder
+        SettingsDialog.CbAutoSave.Checked = Settings.AutoSave
+        SettingsDialog.CbAutoUpdate.Checked = Settings.CheckForUpdates
 
         ' Cancelling leaves every setting, including the GTA path, unchanged.
-        If Dialog.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
+        If SettingsDialog.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
 
-        Settings.GtaPath = Dialog.TbGtaPath.Text
+        Settings.GtaPath = SettingsDialog.TbGtaPath.Text
 
         ' Windows paths are case-insensitive, so only a real change of folder triggers the copy.
-        If Dialog.TbProfilePath.Text.ToLower <> Settings.ProfileFolder.ToLower Then
+        If SettingsDialog.TbProfilePath.Text.ToLower <> Settings.ProfileFolder.ToLower Then
             Try
                 ' Only top-level *.ini files are copied, and the originals stay in the old folder.
                 ' CopyFile throws if the target file already exists, which ends the loop; files
                 ' copied before that remain.
                 For Each File In My.Computer.FileSystem.GetFiles(Settings.ProfileFolder, FileIO.SearchOption.SearchTopLevelOnly, "*.ini")
-                    Dim NewFile = Dialog.TbProfilePath.Text & "\" & My.Computer.FileSystem.GetName(File)
+                    Dim NewFile = SettingsDialog.TbProfilePath.Text & "\" & My.Computer.FileSystem.GetName(File)
 
                     My.Computer.FileSystem.CopyFile(File, NewFile)
                 Next
@@ -142,11 +139,9 @@ Partial Public Class ConfigForm
 
         ' The folder is switched even when the copy failed, so profiles not copied are no longer
         ' listed from the new folder.
-        Settings.ProfileFolder = Dialog.TbProfilePath.Text
-        Settings.AutoSave = Dialog.CbAutoSave.Checked
-        Settings.CheckForUpdates = Dialog.CbAutoUpdate.Checked
-
-        Dialog = Nothing
+        Settings.ProfileFolder = SettingsDialog.TbProfilePath.Text
+        Settings.AutoSave = SettingsDialog.CbAutoSave.Checked
+        Settings.CheckForUpdates = SettingsDialog.CbAutoUpdate.Checked
 
     End Sub
 #End Region
@@ -234,15 +229,13 @@ Partial Public Class ConfigForm
 #End Region
 
     Private Sub ShowAutoConfig() Handles BAutoConfig.Click
-        Dim Dialog = AutoConfigDialog
         ' The action dialog opens only when the first dialog returns OK.
-        If Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If AutoConfigDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' OnlineMode must be set before ShowDialog so the action dialog uses the choice made
             ' here.
-            AutoConfigActionDialog.OnlineMode = Dialog.OnlineMode
+            AutoConfigActionDialog.OnlineMode = AutoConfigDialog.OnlineMode
             AutoConfigActionDialog.ShowDialog()
         End If
-        Dialog = Nothing
     End Sub
 
     Private Sub BBrowseProfiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BBrowseProfiles.Click

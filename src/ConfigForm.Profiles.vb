@@ -73,9 +73,9 @@ Partial Public Class ConfigForm
 
         ' A missing settings.ini is treated as a first run; a file that exists but fails to load
         ' is ignored and is not a first run.
-        If My.Computer.FileSystem.FileExists(Settings.AppDataBaseFolder & "\" & "settings.ini") Then
+        If My.Computer.FileSystem.FileExists(Settings.AppDataBaseFolder & "\settings.ini") Then
             Try
-                Me.Settings.Load(Settings.AppDataBaseFolder & "\" & "settings.ini")
+                Me.Settings.Load(Settings.AppDataBaseFolder & "\settings.ini")
             Catch ex As Exception
             End Try
         Else
@@ -90,7 +90,7 @@ Partial Public Class ConfigForm
     Private Sub SaveSettings()
 
         Try
-            Me.Settings.Save(Settings.AppDataBaseFolder & "\" & "settings.ini")
+            Me.Settings.Save(Settings.AppDataBaseFolder & "\settings.ini")
         Catch ex As Exception
             MsgBox("Unable to save the application settings." & vbNewLine & vbNewLine & "Reason: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
@@ -422,8 +422,6 @@ Partial Public Class ConfigForm
         ' This comes after every control is filled, so the newly shown profile starts unmodified.
         Me.SettingsChanged = False
 
-        s = Nothing
-
         ' Checking the box writes MainProfileName, through CheckedChanged. Unchecking is the only
         ' way the box gets cleared.
         If Me.Settings.MainProfileName = Prof.Name Then
@@ -454,13 +452,11 @@ Partial Public Class ConfigForm
         s.EnableShaders_3_0 = CbEnableShaders3_0.Checked
         s.SkipShaderOptimization = CbSkipShaderOptim.Checked
         s.QuadVertexBuffer = CbQuadVertexBuffer.Checked
-        s.EnableShaders_3_0 = CbEnableShaders3_0.Checked
         s.BugFixMode = CbBugFixMode.SelectedIndex
         s.ForceAnisotropicFiltering = CbForceAF.Checked
         s.MaxAnisotropy = CbAFLevel.SelectedIndex
         s.ForceDisplayRefreshRate = CbForceRR.Checked
         s.DisplayRefreshRateHz = 60
-        s.BugFixMode = CbBugFixMode.SelectedIndex
 
         'Depth buffer
         s.DepthBias = LtbDepthBias.Value
@@ -583,8 +579,6 @@ Partial Public Class ConfigForm
         If Me.Settings.IsMainProfile(CurrentProfile) Then
             SaveToENBFile(CurrentProfile)
         End If
-
-        s = Nothing
 
     End Sub
 

@@ -76,10 +76,9 @@ Module Tools
                 sbData.Append(System.Text.Encoding.ASCII.GetString(ByteArray, 0, Length))
             Loop
 
-            Dim Dummy As String = sbData.ToString()
             Dim Value As Integer = 0
 
-            If Integer.TryParse(Dummy, Value) Then
+            If Integer.TryParse(sbData.ToString(), Value) Then
                 ' The server's number has one digit for each part after the major one: 1100 is 1.1.0.0.
                 If New Version(Value \ 1000, (Value \ 100) Mod 10, (Value \ 10) Mod 10, Value Mod 10) > My.Application.Info.Version Then e.Result(0) = True
             End If

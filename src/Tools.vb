@@ -8,7 +8,7 @@ Module Tools
     Public Function FilterName(ByVal Name As String) As String
         ' Characters that are not allowed in Windows file names; each one is removed wherever it
         ' occurs.
-        Dim BadChars As Char() = {Chr(34), Chr(58), Chr(124), Chr(92), Chr(47), Chr(63), Chr(42), Chr(62), Chr(60)}
+        Dim BadChars As Char() = {ControlChars.Quote, ":"c, "|"c, "\"c, "/"c, "?"c, "*"c, ">"c, "<"c}
 
         If String.IsNullOrEmpty(Name) Then Return ""
 
@@ -35,7 +35,7 @@ Module Tools
             If String.IsNullOrEmpty(GtaPath) = False Then
                 ' The stored path may be quoted, so quotes are removed before taking the parent
                 ' folder.
-                GtaPath = GtaPath.Replace(Chr(34), "")
+                GtaPath = GtaPath.Replace(ControlChars.Quote, "")
 
                 If GtaPath <> "" Then
                     Return My.Computer.FileSystem.GetParentPath(GtaPath)

@@ -1,8 +1,3 @@
-Imports System.Xml.Serialization
-Imports System.IO
-Imports ENBSeries_Configurator_for_GTA_SA.Settings
-Imports System.ComponentModel
-
 Partial Public Class ConfigForm
     Inherits System.Windows.Forms.Form
 

@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Public Class UpdateDialog
     Private Sub BClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BClose.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
